@@ -1,0 +1,54 @@
+Partial Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lvl_DesenvolvidoPor As System.Windows.Forms.Label
+    Friend WithEvents fig_EVTANIX As System.Windows.Forms.PictureBox
+    Friend WithEvents fig_DORREFEN As System.Windows.Forms.PictureBox
+    Friend WithEvents fig_DALVEBEX As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_ValorCobradoTotal As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorTotal As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorCobradoLancamento As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorLanc As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorCobradoConsumo As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorCons As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorCobradoCaptacao As System.Windows.Forms.Label
+    Friend WithEvents lbl_ValorCap As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents txt_ConcentracaoDBO As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_ConcentracaoDeDBO As System.Windows.Forms.Label
+    Friend WithEvents rdbtt_ConcentracaoDeDBO As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_CargaAnualDBO As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_CargaAnualDeDBO As System.Windows.Forms.Label
+    Friend WithEvents rdbtt_CargaAnualDeDBO As System.Windows.Forms.RadioButton
+    Friend WithEvents txt_VolumeAnualLancado As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_VolumeAnualLancado As System.Windows.Forms.Label
+    Friend WithEvents txt_VolumeAnualConsumo As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_VolumeAnualConsumido As System.Windows.Forms.Label
+    Friend WithEvents txt_VolumeAnualCaptacao As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_VolumeAnualCaptado As System.Windows.Forms.Label
+    Friend WithEvents cmbx_ClasseCorpoHidrico As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_ClasseCorpoHidrico As System.Windows.Forms.Label
+    Friend WithEvents cmbx_TipoUsuario As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_TipoUsuario As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Titulo As System.Windows.Forms.Label
+    Friend WithEvents btt_Calcular As System.Windows.Forms.Button
+    Friend WithEvents txt_CoeficienteDeConsumoIrrigacao As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_CoeficienteDeConsumoIrrigacao As System.Windows.Forms.Label
+    Friend WithEvents txt_CoeficienteDeLancamento As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_CoeficienteDeLancamento As System.Windows.Forms.Label
+    Friend WithEvents txt_CoeficienteMultiplicadorT As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_CoeficienteMultiplicadorT As System.Windows.Forms.Label
+    Friend WithEvents txt_PrecoPublicoUnitarioConsumo As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PrecoPublicoUnitarioConsumo As System.Windows.Forms.Label
+    Friend WithEvents txt_PrecoPublicoUnitarioCaptacao As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PrecoPublicoUnitario_Captacao As System.Windows.Forms.Label
+    Friend WithEvents txt_PrecoPublicoUnitarioLancamento As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_PrecoPublicoUnitarioLancamento As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents gerarRelatorioButton As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents ArquivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -45,7 +45,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Friend WithEvents lbl_ValorCobradoLancamento As System.Windows.Forms.Label
     Friend WithEvents lbl_ValorTotal As System.Windows.Forms.Label
     Friend WithEvents lbl_ValorCobradoTotal As System.Windows.Forms.Label
-    Friend WithEvents fig_GAMA As System.Windows.Forms.PictureBox
+    Friend WithEvents fig_EVTANIX As System.Windows.Forms.PictureBox
     Friend WithEvents fig_DALVEBEX As System.Windows.Forms.PictureBox
     Friend WithEvents fig_DORREFEN As System.Windows.Forms.PictureBox
     Friend WithEvents lvl_DesenvolvidoPor As System.Windows.Forms.Label

@@ -22,7 +22,7 @@ Partial Class _01_03_01__00_BaciaDoParanaiba
     Private components As System.ComponentModel.IContainer
 
     Friend WithEvents lvl_DesenvolvidoPor As System.Windows.Forms.Label
-    Friend WithEvents fig_GAMA As System.Windows.Forms.PictureBox
+    Friend WithEvents fig_EVTANIX As System.Windows.Forms.PictureBox
     Friend WithEvents fig_DORREFEN As System.Windows.Forms.PictureBox
     Friend WithEvents fig_DALVEBEX As System.Windows.Forms.PictureBox
     Friend WithEvents lbl_ValorCobrado As System.Windows.Forms.Label

@@ -1,0 +1,56 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Produto02
+    Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Produto02))
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.produto02AxAcroPDF = New AxAcroPDFLib.AxAcroPDF()
+        CType(Me.produto02AxAcroPDF, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'produto02AxAcroPDF
+        '
+        Me.produto02AxAcroPDF.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.produto02AxAcroPDF.Enabled = True
+        Me.produto02AxAcroPDF.Location = New System.Drawing.Point(0, 0)
+        Me.produto02AxAcroPDF.Name = "produto02AxAcroPDF"
+        Me.produto02AxAcroPDF.OcxState = CType(resources.GetObject("produto02AxAcroPDF.OcxState"), System.Windows.Forms.AxHost.State)
+        Me.produto02AxAcroPDF.Size = New System.Drawing.Size(560, 512)
+        Me.produto02AxAcroPDF.TabIndex = 1
+        '
+        'Produto02
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(560, 512)
+        Me.Controls.Add(Me.produto02AxAcroPDF)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "Produto02"
+        Me.Text = "SiCUA - BHSF (Produto02 - Aperfeiçoamento da Metodologia de Cobrança)"
+        CType(Me.produto02AxAcroPDF, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents produto02AxAcroPDF As AxAcroPDFLib.AxAcroPDF
+End Class

@@ -1,0 +1,2 @@
+Public Class SiCUA_SOBRE
+End Class

@@ -8,7 +8,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
         _01_00_00_00_MenuInicial.Show()
     End Sub
 
-    Private Sub cmbx_TipoUsuario_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbx_TipoUsuario_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbx_TipoUsuario.SelectedIndexChanged
 
         Dim selectedTipoUsuario As Object = cmbx_TipoUsuario
 
@@ -59,7 +59,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Function
 
-    Private Sub cmbx_ClasseCorpoHidrico_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub cmbx_ClasseCorpoHidrico_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbx_ClasseCorpoHidrico.SelectedIndexChanged
 
 
         Dim selectedBaciaCH As Object = cmbx_ClasseCorpoHidrico.SelectedItem
@@ -179,7 +179,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Function
 
-    Private Sub txt_VolumeAnualCaptacao_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_VolumeAnualCaptacao_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_VolumeAnualCaptacao.KeyPress
 
 
         ' Every keystroke hides and disables the report controls, including keystrokes rejected
@@ -212,7 +212,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_VolumeAnualConsumo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_VolumeAnualConsumo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_VolumeAnualConsumo.KeyPress
 
         gerarRelatorioButton.Visible = False
         gerarRelatorioButton.Enabled = False
@@ -237,7 +237,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_VolumeAnualLancado_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_VolumeAnualLancado_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_VolumeAnualLancado.KeyPress
 
         gerarRelatorioButton.Visible = False
         gerarRelatorioButton.Enabled = False
@@ -262,7 +262,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_CargaAnualDBO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_CargaAnualDBO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_CargaAnualDBO.KeyPress
 
         gerarRelatorioButton.Visible = False
         gerarRelatorioButton.Enabled = False
@@ -287,7 +287,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_ConcentracaoDBO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txt_ConcentracaoDBO_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_ConcentracaoDBO.KeyPress
 
 
         gerarRelatorioButton.Visible = False
@@ -313,7 +313,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub rdbtt_CargaAnualDeDBO_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub rdbtt_CargaAnualDeDBO_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rdbtt_CargaAnualDeDBO.CheckedChanged
 
         If rdbtt_CargaAnualDeDBO.Checked = True Then
             txt_CargaAnualDBO.Enabled = True

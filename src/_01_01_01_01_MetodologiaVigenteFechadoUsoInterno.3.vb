@@ -10,7 +10,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     'FIM DA ÁREA DE DECLARAÇÃO DE VARIÁVEIS
     '=====================================================
 
-    Private Sub rdbtt_ConcentracaoDeDBO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rdbtt_ConcentracaoDeDBO_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdbtt_ConcentracaoDeDBO.CheckedChanged
         ' Switching the input mode clears the box that becomes editable. A value derived by the
         ' last calculation therefore cannot be taken as user input. The disabled box keeps its
         ' derived number for display.
@@ -27,7 +27,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
         End If
     End Sub
 
-    Private Sub btt_Calcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btt_Calcular_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btt_Calcular.Click
 
         ' A user type must be selected before this runs, because SelectedItem is read directly.
         ' Only the exact text "Irrigação" selects the irrigation path. Any other item goes to the
@@ -112,6 +112,13 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
                     ValorCobradoDeCaptacao = VolumeAnualDeCaptacao * PrecoPublicoUnitarioDeCaptacao * CoeficienteDeCaptacao
                 ElseIf txt_VolumeAnualCaptacao.Text = "0,00" Then
                     Call MessageBox.Show("O Volume Anual de Captação não pode ser igual 0!", "Volume Anual de Captação", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    lbl_ValorCobradoCaptacao.Text = "R$ 0,00"
+                    lbl_ValorCobradoConsumo.Text = "R$ 0,00"
+                    lbl_ValorCobradoLancamento.Text = "R$ 0,00"
+                    lbl_ValorCobradoTotal.Text = "R$ 0,00"
+                    gerarRelatorioButton.Enabled = False
+                    gerarRelatorioButton.Visible = False
+                    arquivoGerarRelatorioToolStripMenuItem.Enabled = False
                 End If
             ElseIf IsNumeric(Me.txt_VolumeAnualCaptacao.Text) = False Then
                 Call MessageBox.Show("Insira o Volume Anual de Captação!", "Volume Anual de Captação", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -194,7 +201,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             ' Only a nonzero discharge unlocks the choice between annual load and concentration.
             ' The three blocks below act on which option is checked. They require a numeric
             ' consumption box, which is filled only when intake exceeds discharge.
-            If IsNumeric(Me.txt_VolumeAnualCaptacao.Text) And IsNumeric(Me.txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text <> "0,00" Then
+            If IsNumeric(Me.txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(Me.txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text <> "0,00" Then
                 rdbtt_CargaAnualDeDBO.Enabled = True
                 rdbtt_ConcentracaoDeDBO.Enabled = True
                 If IsNumeric(Me.txt_VolumeAnualCaptacao.Text) And IsNumeric(Me.txt_VolumeAnualConsumo.Text) And IsNumeric(Me.txt_VolumeAnualLancado.Text) And Me.txt_VolumeAnualLancado.Text <> "0,00" And rdbtt_CargaAnualDeDBO.Enabled = True And rdbtt_ConcentracaoDeDBO.Enabled = True And rdbtt_CargaAnualDeDBO.Checked = False And rdbtt_ConcentracaoDeDBO.Checked = False Then

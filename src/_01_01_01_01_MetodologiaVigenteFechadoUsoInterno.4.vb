@@ -16,7 +16,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' branch. The charge values are copied from the form's result labels, not recomputed here, so
     ''' the report shows whatever the last calculation left on screen.
     ''' </summary>
-    Private Sub arquivoGerarRelatorioSalvarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub arquivoGerarRelatorioSalvarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles arquivoGerarRelatorioSalvarToolStripMenuItem.Click
 
         ' The selected item must equal "Irrigação" exactly. Any other value, including no
         ' selection, falls through to the general branch.

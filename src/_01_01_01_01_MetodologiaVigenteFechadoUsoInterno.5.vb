@@ -9,7 +9,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' selected item "Irrigação"; any other item, or none, takes the second branch. Both branches
     ''' draw the same frame at the same coordinates, so a layout change must be made in both.
     ''' </summary>
-    Private Sub gerarRelatorioButton_Click(sender As Object, e As EventArgs)
+    Private Sub gerarRelatorioButton_Click(sender As Object, e As EventArgs) Handles gerarRelatorioButton.Click
         ' GERAÇÃO DE RELATÓRIO PARA IRRIGAÇÃO, INDEPENDENTE DE OUTRAS CLASSES DE USO
         If cmbx_TipoUsuario.SelectedItem = "Irrigação" Then
 
@@ -21,9 +21,9 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             sfdButton.FileName = cmbx_TipoUsuario.Text & "_" & "Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             sfdButton.Filter = "Arquivo PDF (*.pdf)|*.pdf"
 
-            ' Whether anything is written is decided by the file name read back below, not by the
-            ' value ShowDialog returns.
-            sfdButton.ShowDialog()
+            ' Cancelling blanks the file name, so the empty check below covers both cancel and a
+            ' missing path.
+            If sfdButton.ShowDialog() <> DialogResult.OK Then sfdButton.FileName = ""
 
             Dim endereço As String = sfdButton.FileName
 
@@ -183,7 +183,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             sfdButton.FileName = cmbx_TipoUsuario.Text & "_" & "Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             sfdButton.Filter = "Arquivo PDF (*.pdf)|*.pdf"
 
-            sfdButton.ShowDialog()
+            If sfdButton.ShowDialog() <> DialogResult.OK Then sfdButton.FileName = ""
 
             Dim endereço As String = sfdButton.FileName
 

@@ -9,7 +9,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' Me.Close runs before the main menu is shown. A form closed this way is disposed, so
     ''' reopening it later needs a new instance.
     ''' </summary>
-    Private Sub arquivoFecharToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub arquivoFecharToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles arquivoFecharToolStripMenuItem.Click
 
         'fecha janela atual
         Me.Close()
@@ -22,7 +22,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' <summary>
     ''' Unlike Fechar, this closes both windows instead of going back to the main menu.
     ''' </summary>
-    Private Sub arquivoSairToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub arquivoSairToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles arquivoSairToolStripMenuItem.Click
 
         'fecha janela atual
         Me.Close()
@@ -39,7 +39,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' <summary>
     ''' This does the same steps as Arquivo &gt; Fechar, so keep the two handlers alike.
     ''' </summary>
-    Private Sub janelasInicioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub janelasInicioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasInicioToolStripMenuItem.Click
 
         'fecha janela atual
         Me.Close()
@@ -54,7 +54,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' is reached through its default form instance, so choosing the item again reuses the open
     ''' window rather than creating a second copy.
     ''' </summary>
-    Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
@@ -67,7 +67,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
@@ -206,7 +206,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' Only the Delete key is checked here. Backspace, cutting the text or typing over a selection
     ''' leave report generation as it was.
     ''' </summary>
-    Private Sub txt_VolumeAnualCaptacao_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_VolumeAnualCaptacao_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_VolumeAnualCaptacao.KeyDown
 
         'ao deletar txt, impede geração de relatório
         If e.KeyCode = Keys.Delete Then
@@ -225,7 +225,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     ''' Same rule as the capture volume field. All five KeyDown handlers must change the same three
     ''' controls, or one path to the report stays open.
     ''' </summary>
-    Private Sub txt_VolumeAnualConsumo_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_VolumeAnualConsumo_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_VolumeAnualConsumo.KeyDown
 
         'ao deletar txt, impede geração de relatório
         If e.KeyCode = Keys.Delete Then
@@ -238,7 +238,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_VolumeAnualLancado_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_VolumeAnualLancado_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_VolumeAnualLancado.KeyDown
 
         'ao deletar txt, impede geração de relatório
         If e.KeyCode = Keys.Delete Then
@@ -251,7 +251,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_CargaAnualDBO_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_CargaAnualDBO_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_CargaAnualDBO.KeyDown
 
         'ao deletar txt, impede geração de relatório
         If e.KeyCode = Keys.Delete Then
@@ -264,7 +264,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
     End Sub
 
-    Private Sub txt_ConcentracaoDBO_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txt_ConcentracaoDBO_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles txt_ConcentracaoDBO.KeyDown
 
         'ao deletar txt, impede geração de relatório
         If e.KeyCode = Keys.Delete Then

@@ -2,7 +2,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Inherits System.Windows.Forms.Form
 
     '#GerarRelatorio
-    Private Sub gerarRelatorioButton_Click(sender As Object, e As EventArgs) Handles gerarRelatorioButton.Click
+    Private Sub gerarRelatorioButton_Click(sender As Object, e As EventArgs) Handles gerarRelatorioButton.Click, arquivoGerarRelatorioSalvarToolStripMenuItem.Click
         ' Only the exact item "Irrigação" takes this branch. It uses SelectedItem, while the
         ' report prints the combo's Text. With nothing selected, SelectedItem is Nothing, which
         ' compares as an empty string, so the non-irrigation layout below is used.

@@ -310,12 +310,12 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 txt_VolumeAnualConsumo.Text = VolumeAnualDeConsumo.ToString("#,##0.00")
 
 
-                ValorCobradoDeLancamento = CargaAnualDeDBO * PrecoPublicoUnitarioDeLancamento * CoeficienteDeLancamento
+                ValorCobradoDeLancamento = 0
                 lbl_ValorCobradoLancamento.Text = ValorCobradoDeLancamento.ToString("R$ #,##0.00")
 
-                ' With zero discharge there is no load to enter, so the DBO choices, the discharge
-                ' coefficient and the discharge price are disabled, while t and the other two
-                ' prices stay open.
+                ' With zero discharge there is no load to enter, so the DBO choices and both DBO
+                ' boxes are cleared, the discharge coefficient and the discharge price are
+                ' disabled, while t and the other two prices stay open.
                 rdbtt_CargaAnualDeDBO.Checked = False
                 rdbtt_ConcentracaoDeDBO.Checked = False
 
@@ -324,6 +324,8 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
                 txt_CargaAnualDBO.Enabled = False
                 txt_ConcentracaoDBO.Enabled = False
+                txt_CargaAnualDBO.Text = ""
+                txt_ConcentracaoDBO.Text = ""
                 txt_CoeficienteDeLancamento.Enabled = False
                 txt_CoeficienteMultiplicadorT.Enabled = True
 
@@ -392,9 +394,10 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
             arquivoGerarRelatorioToolStripMenuItem.Enabled = False
 
+            lbl_ValorCobradoCaptacao.Text = "R$ 0,00"
             lbl_ValorCobradoConsumo.Text = "R$ 0,00"
-            lbl_ValorCobradoLancamento.Text = "R$ 0,00"
             lbl_ValorCobradoLancamento.Text = "Sem lançamento"
+            lbl_ValorCobradoTotal.Text = "R$ 0,00"
 
             Dim pergunta As String = "Insira o Preço Público Unitário de Captação!"
             Dim titulo As String = "Preço Público Unitário de Captação"
@@ -434,6 +437,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
             arquivoGerarRelatorioToolStripMenuItem.Enabled = False
 
+            lbl_ValorCobradoConsumo.Text = "R$ 0,00"
             lbl_ValorCobradoLancamento.Text = "Sem lançamento"
 
             lbl_ValorCobradoTotal.Text = "R$ 0,00"
@@ -566,9 +570,9 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text <> "0,00" And VolumeAnualDeCaptacao > VolumeAnualDeLancamento And rdbtt_CargaAnualDeDBO.Enabled And rdbtt_ConcentracaoDeDBO.Enabled And IsNumeric(txt_CargaAnualDBO.Text) And IsNumeric(txt_ConcentracaoDBO.Text) And IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text)) Then
 
                     CoeficienteMultiplicadorT = txt_CoeficienteMultiplicadorT.Text
-                    ' t shows only two decimals here, unlike the other t formats. The next click
-                    ' reads t back from this text.
-                    txt_CoeficienteMultiplicadorT.Text = CoeficienteMultiplicadorT.ToString("#,##0.00")
+                    ' t keeps a third decimal, as the other t formats do, since the next click reads t
+                    ' back from this text.
+                    txt_CoeficienteMultiplicadorT.Text = CoeficienteMultiplicadorT.ToString("#,##0.00#")
 
                 ElseIf (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text <> "0,00" And VolumeAnualDeCaptacao > VolumeAnualDeLancamento And IsNumeric(txt_CargaAnualDBO.Text) And IsNumeric(txt_ConcentracaoDBO.Text) And IsNumeric(txt_CoeficienteDeLancamento.Text) And Not IsNumeric(txt_CoeficienteMultiplicadorT.Text)) Then
                     gerarRelatorioButton.Enabled = False

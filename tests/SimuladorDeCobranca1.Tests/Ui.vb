@@ -24,15 +24,15 @@ Friend Module Ui
         thread.Start()
     End Sub
 
-    ''' <summary>The program's main form, made as it starts: Startup runs, then OnCreateMainForm.</summary>
+    ''' <summary>The program's main form, made as it starts: Startup runs once, then OnCreateMainForm.</summary>
     Public ReadOnly Property MainForm As Form
         Get
             Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
             If application Is Nothing Then
                 application = New SimuladorDeCobranca1.My.MyApplication()
                 GetType(WindowsFormsApplicationBase).GetMethod("OnStartup", flags).Invoke(application, {New StartupEventArgs(New ReadOnlyCollection(Of String)({}))})
-                application.GetType().GetMethod("OnCreateMainForm", flags).Invoke(application, Nothing)
             End If
+            application.GetType().GetMethod("OnCreateMainForm", flags).Invoke(application, Nothing)
             Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(application), Form)
         End Get
     End Property

@@ -8,7 +8,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
     Inherits System.Windows.Forms.Form
 
     'Evento do botão calcular resultados
-    Public Sub calcularButton_Click(sender As Object, e As EventArgs)
+    Public Sub calcularButton_Click(sender As Object, e As EventArgs) Handles calcularButton.Click
 
         'Porcentagem fixas e sujeitas a alterações
         coeficienteDeLancamento = 0.5
@@ -240,11 +240,11 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
                 arquivoGerarRelatorioToolStripMenuItem.Enabled = True
 
                 ' The combo-box tests only confirm that a selection was made. The multiplier
-                ' comes from indiceDeReutilizacaoDeAgua and indiceDeAguaDeReuso, which this
-                ' method reads but never assigns. Example: 0.9 × 0.8 = 0.72 for eficiência.
+                ' comes from indiceDeReutilizacaoDeAgua and indiceDeAguaDeReuso, which the two
+                ' combo boxes set. Example: 0.9 × 0.8 = 0.72 for eficiência.
                 coeficienteDeEficienciaDoUsoDaAgua = indiceDeReutilizacaoDeAgua * indiceDeAguaDeReuso
-                ' This method also reads coeficienteDeClasseDoCorpoHidrico without assigning
-                ' it. A class coefficient of 1.1 with eficiência 0.72 gives a captação
+                ' coeficienteDeClasseDoCorpoHidrico is set by the Classe combo box. A class
+                ' coefficient of 1.1 with eficiência 0.72 gives a captação
                 ' coefficient of 0.792.
                 coeficienteDeCaptacao = coeficienteDeClasseDoCorpoHidrico * coeficienteDeEficienciaDoUsoDaAgua
 
@@ -401,6 +401,9 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
         End If
         'Igual Saneamento
         If tipoDoUsuarioComboBox.SelectedItem.Equals("Saneamento") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
+            ' The report prints the SNIS answer as the reservoir answer is printed for the farms.
+            If simRadioButton.Checked Then indicesNoSNISSimOuNao = "Sim"
+            If naoRadioButton.Checked Then indicesNoSNISSimOuNao = "Não"
             ' Saneamento follows the same granted, measured, lançamento and diluição chain as
             ' Indústria. It then adds per-capita consumption and two loss indices, which build
             ' eficiência in place of the reuse indices.
@@ -1115,6 +1118,10 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
         End If
         'Irrigação
         If tipoDoUsuarioComboBox.SelectedItem.Equals("Irrigação") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
+            ' Kcons_irrig is 0,8 as in the methodology in force; the first commit gives no
+            ' rural-use coefficient, so 1 leaves the product unchanged.
+            coeficienteDeConsumoDeIrrigacao = 0.8D
+            coeficienteDeUsoRural = 1
             ' Irrigação uses the same granted and measured checks but has no lançamento or
             ' diluição inputs. The management, reservoir, method and crop selections feed the
             ' coefficients instead.
@@ -1184,8 +1191,8 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
                 ' With management ("sim") the irrigation factor is 0.7. With soil and system
                 ' coefficients both at 1, eficiência becomes 0.7 instead of 1.
                 coeficienteDeManejoDaIrrigacao = 0.7
-                ' This method reads coeficienteDeManejoDoSolo and
-                ' coeficienteSistemaDeIrrigacao but never assigns them.
+                ' coeficienteDeManejoDoSolo and coeficienteSistemaDeIrrigacao are set by the
+                ' crop and irrigation-method combo boxes.
                 coeficienteDeManejo = coeficienteDeManejoDoSolo * coeficienteDeManejoDaIrrigacao
                 coeficienteDeEficienciaDoUsoDaAgua = coeficienteSistemaDeIrrigacao * coeficienteDeManejo
             ElseIf IsNumeric(volumeAnualDeCaptacaoOutorgadoTextBox.Text) And volumeAnualDeCaptacaoOutorgadoTextBox.Text <> "0,00" And IsNumeric(volumeAnualDeCaptacaoMedidoTextBox.Text) And metodoDeIrrigacaoComboBox.SelectedItem <> "Selecione" And tipoDeCultivoComboBox.SelectedItem <> "Selecione" And simManejoRadioButton.Checked = False And naoManejoRadioButton.Checked = True Then
@@ -1266,8 +1273,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
                 If razaoVolumeMedidoXVolumeOutorgado = 0 Then
                     ' Irrigation consumo is a fraction of the captação volume, not captação
                     ' minus lançamento. For example, 100 000 × 0.8 = 80 000 with a consumo
-                    ' coefficient of 0.8. This method reads coeficienteDeConsumoDeIrrigacao
-                    ' but never assigns it.
+                    ' coefficient of 0.8, set at the top of this branch.
                     volumeAnualDeConsumo = volumeAnualDeCaptacaoOutorgado * coeficienteDeConsumoDeIrrigacao
                     volumeAnualDeConsumoTextBox.Text = volumeAnualDeConsumo.ToString("#,##0.00")
                 ElseIf razaoVolumeMedidoXVolumeOutorgado <> 0 Then
@@ -1360,6 +1366,10 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
         End If
         'Outros
         If tipoDoUsuarioComboBox.SelectedItem.Equals("Aquicultura") Or (tipoDoUsuarioComboBox.SelectedItem.Equals("Criação Animal") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione") Then
+            ' The first commit gives neither an efficiency input nor a rural-use coefficient for
+            ' these types: 1 leaves the product unchanged.
+            coeficienteDeEficienciaDoUsoDaAgua = 1
+            coeficienteDeUsoRural = 1
             ' Aquicultura and Criação Animal repeat the Indústria volume chain. They then ask
             ' the reservoir question, which sets coeficienteDeInfraestrutura for the rural
             ' factor.
@@ -1661,6 +1671,10 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
 
         'Igual Mineração ou Igual Outros
         If tipoDoUsuarioComboBox.SelectedItem.Equals("Mineração") Or (tipoDoUsuarioComboBox.SelectedItem.Equals("Outros") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione") Then
+            ' The first commit gives these types no efficiency or rural coefficient: 1 leaves the
+            ' product unchanged.
+            coeficienteDeEficienciaDoUsoDaAgua = 1
+            coeficienteRural = 1
             'Condições 1ª 
             If IsNumeric(volumeAnualDeCaptacaoOutorgadoTextBox.Text) Then
                 ' Mineração and Outros ask only for the four volumes; no user-type question
@@ -1759,7 +1773,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
                     resultadoDoValorCobradoDeLacamentoLabel.Text = "R$ 0,00"
                     resultadoDoValorCobradoTotalLabel.Text = "R$ 0,00"
                 End If
-                If volumeAnualDeCaptacaoMedidoTextBox.Text = "0,00" And volumeAnualDeLancamentoOutorgadoTextBox.Text <= volumeAnualDeCaptacaoOutorgadoTextBox.Text Then
+                If volumeAnualDeCaptacaoMedidoTextBox.Text = "0,00" And volumeAnualDeLancamento <= volumeAnualDeCaptacaoOutorgado Then
                     volumeAnualDeLancamento = volumeAnualDeLancamentoOutorgadoTextBox.Text
                     volumeAnualDeLancamentoOutorgadoTextBox.Text = volumeAnualDeLancamento.ToString("#,##0.00")
                 ElseIf volumeAnualDeCaptacaoMedidoTextBox.Text = "0,00" And volumeAnualDeLancamento > volumeAnualDeCaptacaoOutorgado Then

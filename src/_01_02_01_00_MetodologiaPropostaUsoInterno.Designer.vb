@@ -484,6 +484,7 @@ Partial Class _01_02_01_00_MetodologiaPropostaUsoInterno
         '
         Me.indiceDeAguaDeReusoComboBox.Enabled = False
         Me.indiceDeAguaDeReusoComboBox.FormattingEnabled = True
+        Me.indiceDeAguaDeReusoComboBox.Items.AddRange(New Object() {"Selecione", "0 - 20%", "21 - 40%", "41 - 60%", "61 - 80%", "81 - 100%"})
         Me.indiceDeAguaDeReusoComboBox.Location = New System.Drawing.Point(106, 40)
         Me.indiceDeAguaDeReusoComboBox.Name = "indiceDeAguaDeReusoComboBox"
         Me.indiceDeAguaDeReusoComboBox.Size = New System.Drawing.Size(81, 21)

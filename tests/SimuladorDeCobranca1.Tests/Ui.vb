@@ -107,7 +107,7 @@ Friend Module Ui
 
     ''' <summary>A report's text as poppler's pdftotext reads it, pages ending in a form feed.</summary>
     Public Function PdfText(path As String) As String
-        Using reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & path & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Using reader = Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 -layout """ & path & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
             Return reader.StandardOutput.ReadToEnd()
         End Using
     End Function

@@ -12,7 +12,12 @@ Partial Public Class _01_03_01__00_BaciaDoParanaiba
     ''' instead of remembering earlier outcomes, so they depend on the formatted text each earlier
     ''' stage writes back.
     ''' </summary>
-    Private Sub btt_Calcular_Click(sender As Object, e As EventArgs)
+    Private Sub btt_Calcular_Click(sender As Object, e As EventArgs) Handles btt_Calcular.Click
+
+        'Preços e coeficiente de lançamento, os mesmos da metodologia vigente
+        precoPublicoUnitarioDeCaptacao = 0.01D
+        precoPublicoUnitarioDeLancamento = 0.07D
+        coeficienteDeLancamento = 1
 
 #Region "IMPLEMENTEÇÃO DE REGRAS PARA CÁLCULO DA COBRANÇA - Água | Convencional"
         Dim usuario As Object = cmbx_TipoUsuario.SelectedItem
@@ -952,8 +957,8 @@ Partial Public Class _01_03_01__00_BaciaDoParanaiba
             cargaAnualDeDBOTextBox.Text = "0,00" And eficienciaDeRemocaoCODBOComboBox.SelectedItem = "Selecione" And
             intervaloIndiceDePerdasComboBox.SelectedItem <> "Selecione") Then
 
-                ' The multiplier is coeficienteSaneamento as it stands. This handler only checks
-                ' that an interval was chosen and does not derive the coefficient from it.
+                ' The multiplier is coeficienteSaneamento, which the loss-index interval combo
+                ' box sets.
                 coeficienteMultiplicadorT = (coeficienteSaneamento)
                 coeficienteDeCaptacao = coeficienteMultiplicadorT * CoeficienteClasseDeCaptacao 'CoeficienteClasseDeCaptacao é o valor de cada clase de captação.
                 razaoEntreVolumeOutorgadoXVolumeMedido = volumeAnualDeCaptacaoMedido / volumeAnualDeCaptacaoOutorgado

@@ -149,10 +149,11 @@ Public Class MetodologiaVigenteFechadoUsoInternoTests
                    menu.Hide()
                    w.Close()
                    Assert.True(menu.Visible)
-                   For Each item In {"arquivoFecharToolStripMenuItem", "janelasInicioToolStripMenuItem"}
+                   For Each menuItem In New Func(Of SimuladorDeCobranca1._01_01_01_01_MetodologiaVigenteFechadoUsoInterno, ToolStripMenuItem)() {
+                       Function(window) window.arquivoFecharToolStripMenuItem, Function(window) window.janelasInicioToolStripMenuItem}
                        menu.Hide()
                        w = Open("Irrigação", "Classe I")
-                       CType(w.GetType().GetProperty(item, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(w), ToolStripMenuItem).PerformClick()
+                       menuItem(w).PerformClick()
                        Assert.True(w.IsDisposed)
                        Assert.True(menu.Visible)
                    Next

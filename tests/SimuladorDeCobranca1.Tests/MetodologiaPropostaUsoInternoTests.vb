@@ -24,10 +24,9 @@ Public Class MetodologiaPropostaUsoInternoTests
 
     ''' <summary>Writes the report of the window's type and returns its text.</summary>
     Private Shared Function Report(w As SimuladorDeCobranca1._01_02_01_00_MetodologiaPropostaUsoInterno) As String
-        Dim path = Ui.NewPdfPath()
-        Dim proposed = Ui.SaveAs(path, Sub() w.gerarRelatorioButton.PerformClick())
+        Dim proposed As String = Nothing
+        Dim text = Ui.SaveReport(Sub() w.gerarRelatorioButton.PerformClick(), proposed)
         Assert.StartsWith(w.tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_", proposed)
-        Dim text = Ui.PdfText(path)
         Assert.Equal(1, text.Count(Function(c) c = vbFormFeed))
         Return text
     End Function

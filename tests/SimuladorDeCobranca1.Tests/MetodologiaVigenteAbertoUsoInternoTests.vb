@@ -105,10 +105,9 @@ Public Class MetodologiaVigenteAbertoUsoInternoTests
     Public Sub SalvarWritesTheReportAndTheTitleBarCloseBringsBackTheStartMenu()
         Ui.Run(Sub()
                    Dim w = Discharging("Indústria", "Classe I", "1")
-                   Dim path = Ui.NewPdfPath()
-                   Dim proposed = Ui.SaveAs(path, Sub() w.arquivoGerarRelatorioSalvarToolStripMenuItem.PerformClick())
+                   Dim proposed As String = Nothing
+                   Dim text = Ui.SaveReport(Sub() w.arquivoGerarRelatorioSalvarToolStripMenuItem.PerformClick(), proposed)
                    Assert.StartsWith("Indústria_Uso.Interno_Metodologia.Vigente(Parâmetros.Personalizados)_", proposed)
-                   Dim text = Ui.PdfText(path)
                    Assert.Equal(1, text.Count(Function(c) c = vbFormFeed))
                    Assert.Contains("R$ 286,00", text)
 

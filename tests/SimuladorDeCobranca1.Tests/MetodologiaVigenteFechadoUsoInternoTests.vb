@@ -68,10 +68,9 @@ Public Class MetodologiaVigenteFechadoUsoInternoTests
                    Dim w = Open("Irrigação", "Classe I")
                    Ui.Type(w.txt_VolumeAnualCaptacao, "10000")
                    w.btt_Calcular.PerformClick()
-                   Dim path = Ui.NewPdfPath()
-                   Dim proposed = Ui.SaveAs(path, Sub() w.arquivoGerarRelatorioSalvarToolStripMenuItem.PerformClick())
+                   Dim proposed As String = Nothing
+                   Dim text = Ui.SaveReport(Sub() w.arquivoGerarRelatorioSalvarToolStripMenuItem.PerformClick(), proposed)
                    Assert.StartsWith("Irrigação_Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_", proposed)
-                   Dim text = Ui.PdfText(path)
                    Assert.Equal(1, text.Count(Function(c) c = vbFormFeed))
                    Assert.Contains("R$ 6,75", text)
 
@@ -79,12 +78,10 @@ Public Class MetodologiaVigenteFechadoUsoInternoTests
                    Ui.SaveAs(Nothing, Sub() w.gerarRelatorioButton.PerformClick())
                    Assert.Equal(before, Directory.GetFiles(".").Length)
 
-                   path = Ui.NewPdfPath()
                    Dim discharge = Industria(w.rdbtt_CargaAnualDeDBO)
                    Ui.Type(discharge.txt_CargaAnualDBO, "500")
                    discharge.btt_Calcular.PerformClick()
-                   Ui.SaveAs(path, Sub() discharge.gerarRelatorioButton.PerformClick())
-                   Assert.Contains("R$ 205,00", Ui.PdfText(path))
+                   Assert.Contains("R$ 205,00", Ui.SaveReport(Sub() discharge.gerarRelatorioButton.PerformClick()))
                End Sub)
     End Sub
 

@@ -100,13 +100,13 @@ Friend Module Ui
         End Using
     End Sub
 
-    ''' <summary>A path in the temporary folder where no file stands yet.</summary>
-    Public Function NewPdfPath() As String
-        Return IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
-    End Function
-
-    ''' <summary>A report's text as poppler's pdftotext reads it, pages ending in a form feed.</summary>
-    Public Function PdfText(path As String) As String
+    ''' <summary>
+    ''' Runs action, saving its report to a new file in the temporary folder; returns the report's
+    ''' text as poppler's pdftotext reads it, each page ending in a form feed, and the proposed name.
+    ''' </summary>
+    Public Function SaveReport(action As Action, Optional ByRef proposed As String = Nothing) As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".pdf")
+        proposed = SaveAs(path, action)
         Using reader = Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 -layout """ & path & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
             Return reader.StandardOutput.ReadToEnd()
         End Using

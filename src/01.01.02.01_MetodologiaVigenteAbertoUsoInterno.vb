@@ -13,6 +13,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
             ' ends up in the file name.
             saveFileRelatorio.FileName = cmbx_TipoUsuario.Text + "_Uso.Interno_Metodologia.Vigente(Parâmetros.Personalizados)_" + CStr(Date.Now.Day) + "." + CStr(Date.Now.Month) + "." + CStr(Date.Now.Year) + "_" + CStr(Date.Now.Hour) + "h" + CStr(Date.Now.Minute) + "min" + CStr(Date.Now.Second) + "s"
             saveFileRelatorio.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            saveFileRelatorio.RestoreDirectory = True
             ' A cancelled dialog clears FileName, so the empty-string test below is the only
             ' cancel signal. No PDF is built in that case.
             If saveFileRelatorio.ShowDialog() <> DialogResult.OK Then saveFileRelatorio.FileName = ""
@@ -45,7 +46,9 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 Dim graphicsPdf As PdfSharp.Drawing.XGraphics = PdfSharp.Drawing.XGraphics.FromPdfPage(paginaPdf)
 
                 'CABEÇALHO
-                graphicsPdf.DrawImage(PdfSharp.Drawing.XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromFile("Cabeca.jpg")
+                    graphicsPdf.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 'QUADRO - TÍTULO
                 Dim canetaQuadro10 As PdfSharp.Drawing.XPen = New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(0, 0, 0))
@@ -184,6 +187,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
             Dim saveFileRelatorio As SaveFileDialog = New SaveFileDialog
             saveFileRelatorio.FileName = cmbx_TipoUsuario.Text + "_Uso.Interno_Metodologia.Vigente(Parâmetros.Personalizados)_" + CStr(Date.Now.Day) + "." + CStr(Date.Now.Month) + "." + CStr(Date.Now.Year) + "_" + CStr(Date.Now.Hour) + "h" + CStr(Date.Now.Minute) + "min" + CStr(Date.Now.Second) + "s"
             saveFileRelatorio.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            saveFileRelatorio.RestoreDirectory = True
             ' As in the irrigation branch, cancelling clears FileName so the empty test below
             ' skips building the PDF.
             If saveFileRelatorio.ShowDialog() <> DialogResult.OK Then saveFileRelatorio.FileName = ""
@@ -209,7 +213,9 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 Dim graphicsPdf As PdfSharp.Drawing.XGraphics = PdfSharp.Drawing.XGraphics.FromPdfPage(paginaPdf)
 
                 'CABEÇALHO
-                graphicsPdf.DrawImage(PdfSharp.Drawing.XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As PdfSharp.Drawing.XImage = PdfSharp.Drawing.XImage.FromFile("Cabeca.jpg")
+                    graphicsPdf.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 'QUADRO - TÍTULO
                 Dim canetaQuadro10 As PdfSharp.Drawing.XPen = New PdfSharp.Drawing.XPen(PdfSharp.Drawing.XColor.FromArgb(0, 0, 0))

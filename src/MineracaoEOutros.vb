@@ -10,7 +10,7 @@ Public Class MineracaoEOutros
 
         ' The whole calculation runs only when the user type is Mineração or Outros. For any
         ' other type, no field or label is changed.
-        If tipoDoUsuarioComboBox.SelectedItem.Equals("Mineração") Or tipoDoUsuarioComboBox.SelectedItem.Equals("Outros") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
+        If (tipoDoUsuarioComboBox.SelectedItem.Equals("Mineração") Or tipoDoUsuarioComboBox.SelectedItem.Equals("Outros")) And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
 
             '--------------------------------------------- Volume Anual de Captação Outorgado-----------------------------------------------------------------------------------
             If IsNumeric(volumeAnualDeCaptacaoOutorgadoTextBox.Text) = True Then

@@ -71,7 +71,9 @@ Public Class RelatoriosPDF
         Dim desenho As XGraphics = XGraphics.FromPdfPage(pagina1)
 
         'Coloca a foto do cabeça em cima do PDF
-        desenho.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+        Using imagemCabeca As XImage = XImage.FromFile("Cabeca.jpg")
+            desenho.DrawImage(imagemCabeca, 0, 28.35, 595.275, 60)
+        End Using
 
         'Cria as linhas horizontais das tabelas, podem ter quantas vários quiser
         Dim linhaHorizontalTabela1 As New XPen(XColor.FromArgb(0, 0, 0))
@@ -315,7 +317,9 @@ Public Class RelatoriosPDF
         Dim desenho As XGraphics = XGraphics.FromPdfPage(pagina1)
 
         'Coloca a foto do cabeça em cima do PDF
-        desenho.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+        Using imagemCabeca As XImage = XImage.FromFile("Cabeca.jpg")
+            desenho.DrawImage(imagemCabeca, 0, 28.35, 595.275, 60)
+        End Using
 
         'Cria as linhas horizontais das tabelas, podem ter quantas vários quiser
         Dim linhaHorizontalTabela1 As New XPen(XColor.FromArgb(0, 0, 0))
@@ -534,7 +538,9 @@ Public Class RelatoriosPDF
         Dim desenho As XGraphics = XGraphics.FromPdfPage(pagina1)
 
         'Coloca a foto do cabeça em cima do PDF
-        desenho.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+        Using imagemCabeca As XImage = XImage.FromFile("Cabeca.jpg")
+            desenho.DrawImage(imagemCabeca, 0, 28.35, 595.275, 60)
+        End Using
 
         'Cria as linhas horizontais das tabelas, podem ter quantas vários quiser
         Dim linhaHorizontalTabela1 As New XPen(XColor.FromArgb(0, 0, 0))
@@ -737,7 +743,9 @@ Public Class RelatoriosPDF
         Dim desenho As XGraphics = XGraphics.FromPdfPage(pagina1)
 
         'Coloca a foto do cabeça em cima do PDF
-        desenho.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+        Using imagemCabeca As XImage = XImage.FromFile("Cabeca.jpg")
+            desenho.DrawImage(imagemCabeca, 0, 28.35, 595.275, 60)
+        End Using
 
         'Cria as linhas horizontais das tabelas, podem ter quantas vários quiser
         Dim linhaHorizontalTabela1 As New XPen(XColor.FromArgb(0, 0, 0))
@@ -932,7 +940,9 @@ Public Class RelatoriosPDF
         Dim desenho As XGraphics = XGraphics.FromPdfPage(pagina1)
 
         'Coloca a foto do cabeça em cima do PDF
-        desenho.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+        Using imagemCabeca As XImage = XImage.FromFile("Cabeca.jpg")
+            desenho.DrawImage(imagemCabeca, 0, 28.35, 595.275, 60)
+        End Using
 
         'Cria as linhas horizontais das tabelas, podem ter quantas vários quiser
         Dim linhaHorizontalTabela1 As New XPen(XColor.FromArgb(0, 0, 0))

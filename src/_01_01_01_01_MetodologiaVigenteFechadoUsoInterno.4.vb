@@ -27,6 +27,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             ' "9h5min7s". File names therefore do not sort in time order.
             arquivo.FileName = cmbx_TipoUsuario.Text & "_Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             arquivo.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            arquivo.RestoreDirectory = True
             ' Cancelling blanks the file name, so the single empty check below covers both cancel
             ' and a missing path.
             If arquivo.ShowDialog() <> DialogResult.OK Then arquivo.FileName = ""
@@ -210,6 +211,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             Dim arquivo As New SaveFileDialog()
             arquivo.FileName = cmbx_TipoUsuario.Text & "_Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             arquivo.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            arquivo.RestoreDirectory = True
             If arquivo.ShowDialog() <> DialogResult.OK Then arquivo.FileName = ""
 
             Dim caminho As String = arquivo.FileName

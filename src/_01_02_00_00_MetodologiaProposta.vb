@@ -17,7 +17,7 @@ Public Class _01_02_00_00_MetodologiaProposta
     ''' before Show.
     ''' </summary>
     Private Sub usoInternoButton_Click(sender As System.Object, e As System.EventArgs) Handles usoInternoButton.Click
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
         ' Hide does not raise FormClosed, so the start menu stays hidden while the chosen window
@@ -25,7 +25,7 @@ Public Class _01_02_00_00_MetodologiaProposta
         Me.Hide()
     End Sub
     Private Sub PCHButton_Click(sender As System.Object, e As System.EventArgs) Handles PCHButton.Click
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_02_00_MetodologiaPropostaPCH.Show()
         Me.Hide()
@@ -35,7 +35,7 @@ Public Class _01_02_00_00_MetodologiaProposta
     ''' Metodologia &gt; Transposição menu item.
     ''' </summary>
     Private Sub transposicaoButton_Click(sender As System.Object, e As System.EventArgs) Handles transposicaoButton.Click
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
         Me.Hide()
@@ -61,7 +61,7 @@ Public Class _01_02_00_00_MetodologiaProposta
         _01_00_00_00_MenuInicial.Show()
     End Sub
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
         Me.Hide()
@@ -70,14 +70,14 @@ Public Class _01_02_00_00_MetodologiaProposta
     ''' The Uso Externo item under the current method opens the transfer window.
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
         Me.Hide()
@@ -85,7 +85,7 @@ Public Class _01_02_00_00_MetodologiaProposta
 
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
         Me.Hide()
@@ -93,14 +93,14 @@ Public Class _01_02_00_00_MetodologiaProposta
 
 
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_02_00_MetodologiaPropostaPCH.Show()
         Me.Hide()
@@ -108,14 +108,14 @@ Public Class _01_02_00_00_MetodologiaProposta
 
 
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         _01_03_01__00_BaciaDoParanaiba.Show()
         Me.Hide()
@@ -126,7 +126,7 @@ Public Class _01_02_00_00_MetodologiaProposta
     ''' turned back on.
     ''' </summary>
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         ManualDoUsuario.Show()
     End Sub
@@ -136,34 +136,34 @@ Public Class _01_02_00_00_MetodologiaProposta
     ''' usable behind them.
     ''' </summary>
     Private Sub Produto01ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto01ToolStripMenuItem.Click
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         Produto01.Show()
     End Sub
 
 
     Private Sub Produto02ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto02ToolStripMenuItem.Click
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         Produto02.Show()
     End Sub
 
 
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         SiCUA_SOBRE.Show()
     End Sub
 
   
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         Produto03.Show()
     End Sub
 
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = New Drawing.Point(Me.DesktopLocation.X, Me.DesktopLocation.Y)
         Produto04.Show()
     End Sub

@@ -24,13 +24,12 @@ Partial Public Class _01_03_01__00_BaciaDoParanaiba
 
 
 #Region "Aquicultura e Dessedentação Animal"
-        ' VB evaluates And before Or, so the class and base-year selections gate only Irrigação.
-        ' Aquicultura and Dessedentação Animal enter this block even with those combos on
-        ' "Selecione". Or and And evaluate every operand, so SelectedItem must not be Nothing:
+        ' The sector tests are grouped, so the class and base-year selections gate all three
+        ' sectors. Or and And evaluate every operand, so SelectedItem must not be Nothing:
         ' Equals on it would throw before any message is shown.
-        If cmbx_TipoUsuario.SelectedItem.Equals("Aquicultura") Or
+        If (cmbx_TipoUsuario.SelectedItem.Equals("Aquicultura") Or
             cmbx_TipoUsuario.SelectedItem.Equals("Dessedentação Animal") Or
-            (cmbx_TipoUsuario.SelectedItem.Equals("Irrigação") And cmbx_ClasseCorpoHidrico.SelectedItem <> "Selecione" And anoBaseDeProgressaoComboBox.SelectedItem <> "Selecione") Then
+            cmbx_TipoUsuario.SelectedItem.Equals("Irrigação")) And cmbx_ClasseCorpoHidrico.SelectedItem <> "Selecione" And anoBaseDeProgressaoComboBox.SelectedItem <> "Selecione" Then
 
             'IMPLEMENTAÇÃO DE CÁLCULO PARA A CAPTAÇÃO
             'Verificação - Volume de captação outorgado não pode ser nulo ou valor não pode ser letras
@@ -478,9 +477,8 @@ Partial Public Class _01_03_01__00_BaciaDoParanaiba
 #End Region
 
 #Region "Indústria e Mineração"
-        ' The same precedence applies here. The class and base-year selections gate only
-        ' Mineração, and Indústria enters regardless of them.
-        If cmbx_TipoUsuario.SelectedItem.Equals("Indústria") Or (cmbx_TipoUsuario.SelectedItem.Equals("Mineração") And cmbx_ClasseCorpoHidrico.SelectedItem <> "Selecione" And anoBaseDeProgressaoComboBox.SelectedItem <> "Selecione") Then
+        ' As above, the class and base-year selections gate both Indústria and Mineração.
+        If (cmbx_TipoUsuario.SelectedItem.Equals("Indústria") Or cmbx_TipoUsuario.SelectedItem.Equals("Mineração")) And cmbx_ClasseCorpoHidrico.SelectedItem <> "Selecione" And anoBaseDeProgressaoComboBox.SelectedItem <> "Selecione" Then
 
 
             'IMPLEMENTAÇÃO DE CÁLCULO PARA A CAPTAÇÃO

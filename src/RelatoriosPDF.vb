@@ -32,6 +32,7 @@ Public Class RelatoriosPDF
         dialogoSalvar.FileName = tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_" & Date.Now.Day & "." & Date.Now.Month & "." & Date.Now.Year & "_" & Date.Now.Hour & "h" & Date.Now.Minute & "min" & Date.Now.Second & "s"
         'Definindo a extensão do arquivo
         dialogoSalvar.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+        dialogoSalvar.RestoreDirectory = True
         ' Anything other than OK returns before any PDF object exists.
         If dialogoSalvar.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Return
@@ -285,6 +286,7 @@ Public Class RelatoriosPDF
         dialogoSalvar.FileName = tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_" & Date.Now.Day & "." & Date.Now.Month & "." & Date.Now.Year & "_" & Date.Now.Hour & "h" & Date.Now.Minute & "min" & Date.Now.Second & "s"
         'Definindo a extensão do arquivo
         dialogoSalvar.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+        dialogoSalvar.RestoreDirectory = True
         ' A cancel returns before any document is created.
         If dialogoSalvar.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Return
@@ -507,6 +509,7 @@ Public Class RelatoriosPDF
         dialogoSalvar.FileName = tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_" & Date.Now.Day & "." & Date.Now.Month & "." & Date.Now.Year & "_" & Date.Now.Hour & "h" & Date.Now.Minute & "min" & Date.Now.Second & "s"
         'Definindo a extensão do arquivo
         dialogoSalvar.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+        dialogoSalvar.RestoreDirectory = True
         If dialogoSalvar.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Return
         End If
@@ -712,6 +715,7 @@ Public Class RelatoriosPDF
         dialogoSalvar.FileName = tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_" & Date.Now.Day & "." & Date.Now.Month & "." & Date.Now.Year & "_" & Date.Now.Hour & "h" & Date.Now.Minute & "min" & Date.Now.Second & "s"
         'Definindo a extensão do arquivo
         dialogoSalvar.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+        dialogoSalvar.RestoreDirectory = True
         If dialogoSalvar.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Return
         End If
@@ -909,6 +913,7 @@ Public Class RelatoriosPDF
         dialogoSalvar.FileName = tipoDoUsuarioComboBox.Text & "_Uso.Interno_Metodologia.Proposta_" & Date.Now.Day & "." & Date.Now.Month & "." & Date.Now.Year & "_" & Date.Now.Hour & "h" & Date.Now.Minute & "min" & Date.Now.Second & "s"
         'Definindo a extensão do arquivo
         dialogoSalvar.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+        dialogoSalvar.RestoreDirectory = True
         If dialogoSalvar.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
             Return
         End If

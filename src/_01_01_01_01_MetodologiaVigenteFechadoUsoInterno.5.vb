@@ -20,6 +20,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
             ' "…_5.3.<year>_9h7min3s".
             sfdButton.FileName = cmbx_TipoUsuario.Text & "_" & "Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             sfdButton.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            sfdButton.RestoreDirectory = True
 
             ' Cancelling blanks the file name, so the empty check below covers both cancel and a
             ' missing path.
@@ -182,6 +183,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
             sfdButton.FileName = cmbx_TipoUsuario.Text & "_" & "Uso.Interno_Metodologia.Vigente(Parâmetros.Predefinidos)_" & DateTime.Now.Day & "." & DateTime.Now.Month & "." & DateTime.Now.Year & "_" & DateTime.Now.Hour & "h" & DateTime.Now.Minute & "min" & DateTime.Now.Second & "s"
             sfdButton.Filter = "Arquivo PDF (*.pdf)|*.pdf"
+            sfdButton.RestoreDirectory = True
 
             If sfdButton.ShowDialog() <> DialogResult.OK Then sfdButton.FileName = ""
 

@@ -56,7 +56,9 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
                 ' not found, the image load fails before anything is saved. The image spans the
                 ' full page width (595.275 pt = 210 mm) and starts 28.35 pt (1 cm) from the top,
                 ' so it ends at y 88.35.
-                grafico.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As XImage = XImage.FromFile("Cabeca.jpg")
+                    grafico.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 Dim linha As New XPen(XColor.FromArgb(0, 0, 0))
 
@@ -231,7 +233,9 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
                 pagina.Orientation = PageOrientation.Portrait
                 Dim grafico As XGraphics = XGraphics.FromPdfPage(pagina)
 
-                grafico.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As XImage = XImage.FromFile("Cabeca.jpg")
+                    grafico.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 Dim linha As New XPen(XColor.FromArgb(0, 0, 0))
 

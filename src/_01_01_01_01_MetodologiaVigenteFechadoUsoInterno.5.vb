@@ -54,7 +54,9 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
                 ' cm) to 88.35. The footer sits at 813.54, which is 841.89 − 28.35, so both keep a
                 ' 1 cm margin. The image is read from "Cabeca.jpg" relative to the working
                 ' directory. If it cannot be loaded, the call throws and no file is saved.
-                graficoPDF.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As XImage = XImage.FromFile("Cabeca.jpg")
+                    graficoPDF.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 'QUADRO COM CONTORNO
 
@@ -209,7 +211,9 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
 
                 ' Same header as the irrigation branch: full width, 1 cm from the top, loaded from
                 ' "Cabeca.jpg" in the working directory.
-                graficoPDF.DrawImage(XImage.FromFile("Cabeca.jpg"), 0, 28.35, 595.275, 60)
+                Using imagemCabecalho As XImage = XImage.FromFile("Cabeca.jpg")
+                    graficoPDF.DrawImage(imagemCabecalho, 0, 28.35, 595.275, 60)
+                End Using
 
                 'QUADRO COM CONTORNO
 

@@ -1365,7 +1365,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
             End If
         End If
         'Outros
-        If tipoDoUsuarioComboBox.SelectedItem.Equals("Aquicultura") Or (tipoDoUsuarioComboBox.SelectedItem.Equals("Criação Animal") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione") Then
+        If (tipoDoUsuarioComboBox.SelectedItem.Equals("Aquicultura") Or tipoDoUsuarioComboBox.SelectedItem.Equals("Criação Animal")) And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
             ' The first commit gives neither an efficiency input nor a rural-use coefficient for
             ' these types: 1 leaves the product unchanged.
             coeficienteDeEficienciaDoUsoDaAgua = 1
@@ -1670,7 +1670,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
         End If
 
         'Igual Mineração ou Igual Outros
-        If tipoDoUsuarioComboBox.SelectedItem.Equals("Mineração") Or (tipoDoUsuarioComboBox.SelectedItem.Equals("Outros") And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione") Then
+        If (tipoDoUsuarioComboBox.SelectedItem.Equals("Mineração") Or tipoDoUsuarioComboBox.SelectedItem.Equals("Outros")) And classeDoCorpoHidricoComboBox.SelectedItem <> "Selecione" And anoBaseComboBox.SelectedItem <> "Selecione" Then
             ' The first commit gives these types no efficiency or rural coefficient: 1 leaves the
             ' product unchanged.
             coeficienteDeEficienciaDoUsoDaAgua = 1

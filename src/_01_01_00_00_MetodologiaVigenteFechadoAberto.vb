@@ -18,7 +18,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     ''' leads to the "Aberto" windows.
     ''' </summary>
     Private Sub btt_ParametrosPredefinidos_Click(sender As Object, e As EventArgs) Handles btt_ParametrosPredefinidos.Click
-        _01_01_01_00_MetodologiaVigenteFechadoInternoExterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_00_MetodologiaVigenteFechadoInternoExterno.StartPosition = FormStartPosition.Manual
         _01_01_01_00_MetodologiaVigenteFechadoInternoExterno.DesktopLocation = DesktopLocation
         ' This window is hidden, not closed, so FormClosed does not bring back the main menu while
         ' the next window is open. It keeps its state for when it is shown again.
@@ -28,7 +28,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub btt_DefinirOsParametros_Click(sender As Object, e As EventArgs) Handles btt_DefinirOsParametros.Click
-        _01_01_02_00_MetodologiaVigenteAbertoInternoExterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_00_MetodologiaVigenteAbertoInternoExterno.StartPosition = FormStartPosition.Manual
         _01_01_02_00_MetodologiaVigenteAbertoInternoExterno.DesktopLocation = DesktopLocation
         _01_01_02_00_MetodologiaVigenteAbertoInternoExterno.Show()
         'ESCONDER ESTA JANELA
@@ -60,7 +60,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     ''' location, show it, then hide this window.
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = DesktopLocation
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
         'ESCONDER ESTA JANELA
@@ -71,7 +71,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     ''' The "Uso Externo" items open the transposition windows.
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = DesktopLocation
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
         'ESCONDER ESTA JANELA
@@ -79,7 +79,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = DesktopLocation
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
         'ESCONDER ESTA JANELA
@@ -87,7 +87,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = DesktopLocation
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
         'ESCONDER ESTA JANELA
@@ -95,7 +95,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = DesktopLocation
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
         'ESCONDER ESTA JANELA
@@ -103,7 +103,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = DesktopLocation
         _01_02_02_00_MetodologiaPropostaPCH.Show()
         'ESCONDER ESTA JANELA
@@ -111,7 +111,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = DesktopLocation
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
         'ESCONDER ESTA JANELA
@@ -119,7 +119,7 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     End Sub
 
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = DesktopLocation
         _01_03_01__00_BaciaDoParanaiba.Show()
         'ESCONDER ESTA JANELA
@@ -131,36 +131,36 @@ Public Class _01_01_00_00_MetodologiaVigenteFechadoAberto
     ''' window still returns to the main menu while they stay open.
     ''' </summary>
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = DesktopLocation
         ManualDoUsuario.Show()
     End Sub
 
     Private Sub Produto01ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto01ToolStripMenuItem.Click
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = DesktopLocation
         Produto01.Show()
     End Sub
     Private Sub Produto02ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto02ToolStripMenuItem.Click
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = DesktopLocation
         Produto02.Show()
     End Sub
 
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = DesktopLocation
         SiCUA_SOBRE.Show()
     End Sub
 
     Private Sub Produto03SimulaçãoeAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto03SimulaçãoeAvaliaçãoDosImpactosToolStripMenuItem.Click
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = DesktopLocation
         Produto03.Show()
     End Sub
 
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = DesktopLocation
         Produto04.Show()
     End Sub

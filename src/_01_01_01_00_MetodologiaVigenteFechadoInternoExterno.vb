@@ -15,7 +15,7 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
 
     Private Sub btt_UsoInterno_Click(sender As Object, e As EventArgs) Handles btt_UsoInterno.Click
         '' Fechado - Interno
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
         ' Hide rather than Close keeps this instance alive and keeps FormClosed from running,
@@ -25,7 +25,7 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
 
     Private Sub btt_Transposicao_Click(sender As Object, e As EventArgs) Handles btt_Transposicao.Click
         '' Fechado - Transposição
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
         ' Same rule as the Uso Interno button: this window is hidden, not closed, so the initial
@@ -56,7 +56,7 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
         '' Fechado - Interno
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
         Me.Hide()
@@ -68,7 +68,7 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
         '' Fechado - Transposição
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
         Me.Hide()
@@ -80,14 +80,14 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
     ''' closing it.
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
         Me.Hide()
@@ -98,35 +98,35 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
     ''' them showing it or the initial menu.
     ''' </summary>
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation
         _01_02_02_00_MetodologiaPropostaPCH.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
         Me.Hide()
     End Sub
 
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
         _01_03_01__00_BaciaDoParanaiba.Show()
         Me.Hide()
     End Sub
 
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = Me.DesktopLocation
         ManualDoUsuario.Show()
     End Sub
@@ -136,31 +136,31 @@ Public Class _01_01_01_00_MetodologiaVigenteFechadoInternoExterno
     ''' and FormClosed does not run.
     ''' </summary>
     Private Sub Produto01ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Produto01ToolStripMenuItem.Click
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = Me.DesktopLocation
         Produto01.Show()
     End Sub
 
     Private Sub Produto02ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Produto02ToolStripMenuItem.Click
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = Me.DesktopLocation
         Produto02.Show()
     End Sub
 
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = Me.DesktopLocation
         SiCUA_SOBRE.Show()
     End Sub
 
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = Me.DesktopLocation
         Produto03.Show()
     End Sub
 
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = Me.DesktopLocation
         Produto04.Show()
     End Sub

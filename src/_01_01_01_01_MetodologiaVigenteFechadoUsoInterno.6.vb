@@ -57,7 +57,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         ' Both placement values are set before Show, because the start position only counts before
         ' the window is first displayed.
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
@@ -70,7 +70,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -81,7 +81,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -96,7 +96,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -107,7 +107,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -118,7 +118,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -129,7 +129,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -144,7 +144,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -155,7 +155,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub Produto01ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto01ToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -166,7 +166,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub Produto02ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto02ToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -177,7 +177,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -188,7 +188,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = Me.DesktopLocation
 
         'abre janela
@@ -282,7 +282,7 @@ Partial Public Class _01_01_01_01_MetodologiaVigenteFechadoUsoInterno
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
 
         'define onde startara a nova janela
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = Me.DesktopLocation
 
         'abre janela

@@ -20,7 +20,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
         ' Both are set before Show, since the start position takes effect only when the window is
         ' first displayed. Forms are reached through their Visual Basic default instances, so the
         ' same window is reused while it stays open.
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
 
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
@@ -32,7 +32,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub btt_TransposicaoNM_Click(sender As Object, e As EventArgs) Handles btt_TransposicaoNM.Click
 
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
 
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
@@ -67,7 +67,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
 
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation
 
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
@@ -81,7 +81,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
 
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
 
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
@@ -94,7 +94,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
     ''' </summary>
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
 
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
 
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
@@ -104,7 +104,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
 
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
 
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
@@ -114,7 +114,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
 
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation
 
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
@@ -124,7 +124,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
 
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation
 
         _01_02_02_00_MetodologiaPropostaPCH.Show()
@@ -134,7 +134,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
 
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation
 
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
@@ -144,7 +144,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
 
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
 
         _01_03_01__00_BaciaDoParanaiba.Show()
@@ -154,7 +154,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
 
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = Me.DesktopLocation
 
         ' Help and document windows open next to this screen, which stays visible behind them.
@@ -164,7 +164,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub Produto01ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto01ToolStripMenuItem.Click
 
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = Me.DesktopLocation
 
         Produto01.Show()
@@ -174,7 +174,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub Produto02ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto02ToolStripMenuItem.Click
 
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = Me.DesktopLocation
 
         Produto02.Show()
@@ -183,7 +183,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
 
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = Me.DesktopLocation
 
         SiCUA_SOBRE.Show()
@@ -192,7 +192,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
 
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = Me.DesktopLocation
 
         Produto03.Show()
@@ -201,7 +201,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
 
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = Me.DesktopLocation
 
         Produto04.Show()

@@ -35,7 +35,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
         ' StartPosition is read only when the window is first shown, so it and DesktopLocation
         ' must be set before Show. The same order is used for every window opened from this form.
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show() 'Comando para abrir o formulário PARÂMETROS PREDEFINIDOS (USO INTERNO) obtido após clicar no botão PARÂMETROS PREDEFINIDOS pertencente ao menu MODELO PREDEFINIDO presente 01_00_01_00_MenuModeloPropostaMetodologiaVigente
         ' The window is hidden rather than closed, so this instance and the values typed into it
@@ -48,7 +48,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
         ' Unlike the predefined internal-use window above, opening this one leaves the current
         ' window visible, so both stay open.
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show() 'Comando para abrir o formulário PARÂMETROS PREDEFINIDOS (USO EXTERNO) obtido após clicar no botão PARÂMETROS PREDEFINIDOS pertencente ao menu ANÁLISE DE TRANSPOSIÇÃO presente 01_00_02_00_MenuModeloPropostaMetodologiaVigente.vb
     End Sub
@@ -57,7 +57,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
         ' This window stays open alongside the current one. Only the predefined internal-use item
         ' hides it.
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show() 'Comando para abrir o formulário PARÂMETROS PERSONALIZADOS (USO EXTERNO) obtido após clicar no botão PARÂMETROS PERSONALIZADOS pertencente ao menu ANÁLISE DE TRANSPOSIÇÃO presente 01_00_02_00_MenuModeloPropostaMetodologiaVigente.vb
     End Sub
@@ -65,21 +65,21 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     'Comando para abrir outro formulário, conforme descrito abaixo:
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
         ' This window opens next to this one, and the current window is neither hidden nor closed.
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show() 'Comando para abrir o formulário PARÂMETROS PERSONALIZADOS (USO INTERNO) obtido após clicar no botão USO INTERNO pertencente ao menu NOVA METODOLOGIA presente 01_00_01_00_MenuModeloPropostaMetodologiaVigente.vb
     End Sub
 
     'Comando para abrir outro formulário, conforme descrito abaixo:
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation  'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_02_02_00_MetodologiaPropostaPCH.Show() 'Comando para abrir o formulário PARÂMETROS PERSONALIZADOS (USO EXTERNO) obtido após clicar no botão PARÂMETROS PCH pertencente ao menu NOVA METODOLOGIA presente 01_00_01_00_MenuModeloPropostaMetodologiaVigente.vb
     End Sub
 
     'Comando para abrir outro formulário, conforme descrito abaixo:
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation  'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show() 'Comando para abrir o formulário PARÂMETROS PERSONALIZADOS (USO EXTERNO) obtido após clicar no botão TRANSPOSIÇÃO pertencente ao menu NOVA METODOLOGIA presente 01_00_01_00_MenuModeloPropostaMetodologiaVigente.vb
     End Sub
@@ -88,7 +88,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
         ' The river-basin window is opened without hiding this one, so the entered parameters stay
         ' on screen.
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         _01_03_01__00_BaciaDoParanaiba.Show() 'Comando para abrir o formulário BACIA DO PARANAÍBA
     End Sub
@@ -100,7 +100,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     'Cria o comando comando para obter a janela de ajuda
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
         ' The manual opens on top of this window, which stays open and editable.
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         ManualDoUsuario.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         ManualDoUsuario.Show() 'Comando para abrir o formulário MANUAL DO USUÁRIO obtido após clicar em MANUAL DO USUÁRIO, presente 01_00_00_00_MenuInicial
     End Sub
@@ -109,7 +109,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
         ' This follows the same centre-then-place-then-show order as the other windows opened
         ' here.
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = Me.DesktopLocation
         SiCUA_SOBRE.Show()
     End Sub
@@ -120,7 +120,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
     'Cria o comando para abrir a janela do PRODUTO 01, presente no menu GERAR RELATÓRIO
     Private Sub Produto01ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto01ToolStripMenuItem.Click
-        Produto01.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        Produto01.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         Produto01.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         ' The same Produto01 instance is shared with the predefined-parameters window. Whether it
         ' opens empty or partly filled depends on which window opened it last.
@@ -129,21 +129,21 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
     'Cria o comando para abrir a janela do PRODUTO 02, presente no menu GERAR RELATÓRIO
     Private Sub Produto02ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto02ToolStripMenuItem.Click
-        Produto02.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        Produto02.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         Produto02.DesktopLocation = Me.DesktopLocation  'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         Produto02.Show() 'Comando para abrir o formulário de dados do PRODUTO 02 obtido após clicar no item PRODUTO 02, presente no menu GERAR RELATÓRIO da barra de ferramentas, na borda superior da janela
     End Sub
 
     'Cria o comando para abrir a janela do PRODUTO 03, presente no menu GERAR RELATÓRIO
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
-        Produto03.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        Produto03.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         Produto03.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         Produto03.Show() 'Comando para abrir o formulário de dados do PRODUTO 03, obtido após clicar no item PRODUTO 03, presente no menu GERAR RELATÓRIO da barra de ferramentas, na borda superior da janela
     End Sub
 
     'Cria o comando para abrir a janela do PRODUTO 04, presente no menu GERAR RELATÓRIO
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
-        Produto04.StartPosition = FormStartPosition.CenterScreen 'Configura o comando para que a janela abra de modo centralizado
+        Produto04.StartPosition = FormStartPosition.Manual 'Configura o comando para que a janela abra de modo centralizado
         Produto04.DesktopLocation = Me.DesktopLocation 'Configura o comando para que a janela abra na mesma tela de onde o comando foi dado. Comando necessário no uso de monitores duplos
         Produto04.Show() 'Comando para abrir o formulário de dados do PRODUTO 04, obtido após clicar no item PRODUTO 04, presente no menu GERAR RELATÓRIO da barra de ferramentas, na borda superior da janela
     End Sub

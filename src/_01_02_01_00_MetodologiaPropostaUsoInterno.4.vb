@@ -131,7 +131,7 @@ Partial Public Class _01_02_01_00_MetodologiaPropostaUsoInterno
     ''' Opens a window beside this one, at this window's place.
     ''' </summary>
     Private Sub abrir(janela As Form)
-        janela.StartPosition = FormStartPosition.CenterScreen
+        janela.StartPosition = FormStartPosition.Manual
         janela.DesktopLocation = Me.DesktopLocation
         janela.Show()
     End Sub

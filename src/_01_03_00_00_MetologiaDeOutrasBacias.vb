@@ -17,7 +17,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
     '' BOTOTES 
     Private Sub btt_ParametrosPredefinidos_Click(sender As Object, e As EventArgs) Handles btt_ParametrosPredefinidos.Click
         '' Ativa a janela de classe "_01_03_01__00_BaciaDoParanaiba" e desativa a janela classe "_01_03_00_00_MetologiaDeOutrasBacias"
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         ' Placement is set on every call, so it is applied again even when the default instance
         ' has been shown before.
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
@@ -63,7 +63,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_01_01_01_MetodologiaVigenteFechadoUsoInterno".
-        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
         ' Same pattern as the button: this window is only hidden, so the main menu stays as it
@@ -74,7 +74,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_01_01_02_MetodologiaVigenteFechadoTransposicao".
-        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
         Me.Hide()
@@ -84,7 +84,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_01_02_01_MetodologiaVigenteAbertoUsoInterno".
-        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
         Me.Hide()
@@ -95,7 +95,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_01_02_02_MetodologiaVigenteAbertoTransposicao".
-        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.CenterScreen
+        _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
         Me.Hide()
@@ -104,7 +104,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_02_01_00_MetodologiaPropostaUsoInterno".
-        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.CenterScreen
+        _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
         Me.Hide()
@@ -113,7 +113,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_02_02_00_MetodologiaPropostaPCH".
-        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.CenterScreen
+        _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation
         _01_02_02_00_MetodologiaPropostaPCH.Show()
         Me.Hide()
@@ -121,7 +121,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_02_03_00_MetodologiaPropostaAlocacaoExterna".
-        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.CenterScreen
+        _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
         Me.Hide()
@@ -131,7 +131,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
         '' Ocultar janela ativa "_01_03_00_00_MetologiaDeOutrasBacias" e ativar janela de classe "_01_03_01__00_BaciaDoParanaiba".
-        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.CenterScreen
+        _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
         ' Opens the same default instance as the button, so both paths lead to one shared window.
         _01_03_01__00_BaciaDoParanaiba.Show()
@@ -142,7 +142,7 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
     '' MENU AJUDA 
     Private Sub ajudaManualDoUsuárioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ajudaManualDoUsuárioToolStripMenuItem.Click
         '' Acessar o Manual do Usuário. Respectiva Janela de classe: "ManualDoUsuario"
-        ManualDoUsuario.StartPosition = FormStartPosition.CenterScreen
+        ManualDoUsuario.StartPosition = FormStartPosition.Manual
         ManualDoUsuario.DesktopLocation = Me.DesktopLocation
         ' Help windows open beside this one. This window is not hidden, so closing them leaves it
         ' where it was.
@@ -151,13 +151,13 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
     End Sub
     Private Sub Produto01ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto01ToolStripMenuItem.Click
         '' Acessar o Produto 1 dos contratos. Respectiva Janela de classe: "Produto01"
-        Produto01.StartPosition = FormStartPosition.CenterScreen
+        Produto01.StartPosition = FormStartPosition.Manual
         Produto01.DesktopLocation = Me.DesktopLocation
         Produto01.Show()
     End Sub
     Private Sub Produto02ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto02ToolStripMenuItem.Click
         '' Acessar o Produto 2 dos contratos. Respectiva Janela de classe: "Produto02"
-        Produto02.StartPosition = FormStartPosition.CenterScreen
+        Produto02.StartPosition = FormStartPosition.Manual
         Produto02.DesktopLocation = Me.DesktopLocation
         Produto02.Show()
     End Sub
@@ -165,21 +165,21 @@ Public Class _01_03_00_00_MetologiaDeOutrasBacias
 
     Private Sub ajudaSobreSiCUAToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ajudaSobreSiCUAToolStripMenuItem.Click
         '' Acessar o Sobre o SiCUA - BHSF. Respectiva Janela de classe: "SiCUA_SOBRE"
-        SiCUA_SOBRE.StartPosition = FormStartPosition.CenterScreen
+        SiCUA_SOBRE.StartPosition = FormStartPosition.Manual
         SiCUA_SOBRE.DesktopLocation = Me.DesktopLocation
         SiCUA_SOBRE.Show()
     End Sub
 
     Private Sub Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto03SimulaçãoEAvaliaçãoDosImpactosToolStripMenuItem.Click
         '' Acessar o Produto 3 dos contratos. Respectiva Janela de classe: "Produto03"
-        Produto03.StartPosition = FormStartPosition.CenterScreen
+        Produto03.StartPosition = FormStartPosition.Manual
         Produto03.DesktopLocation = Me.DesktopLocation
         Produto03.Show()
     End Sub
 
     Private Sub Produto04SimuladorDaCobrançaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Produto04SimuladorDaCobrançaToolStripMenuItem.Click
         '' Acessar o Produto 4 dos contratos. Respectiva Janela de classe: "Produto04"
-        Produto04.StartPosition = FormStartPosition.CenterScreen
+        Produto04.StartPosition = FormStartPosition.Manual
         Produto04.DesktopLocation = Me.DesktopLocation
         Produto04.Show()
     End Sub

@@ -24,7 +24,9 @@ Public Class BaciaDoParanaibaTests
     Public Sub FarmSectorsScaleByTheirReservoirAnswer()
         Ui.Run(Sub()
                    ' Sim: Kcap 0,07 · 1,1; ratio 0,5 → (20000 + 40000 + 20000) · 0,01 · 0,077.
-                   Dim w = Open("Aquicultura", "Classe I", "100000", "50000", "1000")
+                   Dim w = Open("Aquicultura", "Selecione", "100000", "50000", "1000")
+                   Assert.Empty(Calculate(w))
+                   w.cmbx_ClasseCorpoHidrico.SelectedItem = "Classe I"
                    Assert.Equal({"Selecione a Eficiência de Remoção da Carga Anual de DBO!"}, Calculate(w))
                    w.eficienciaDeRemocaoCODBOComboBox.SelectedItem = "75 - 85%"
                    w.simRadioButton.Checked = True
@@ -43,8 +45,10 @@ Public Class BaciaDoParanaibaTests
     <Fact>
     Public Sub IndustriaBillsTheMeasuredVolumeAboveTheLicence()
         Ui.Run(Sub()
-                   Dim w = Open("Indústria", "Classe III", "100000", "120000", "500")
+                   Dim w = Open("Indústria", "Selecione", "100000", "120000", "500")
                    w.eficienciaDeRemocaoCODBOComboBox.SelectedItem = "0 - 74%"
+                   Assert.Empty(Calculate(w))
+                   w.cmbx_ClasseCorpoHidrico.SelectedItem = "Classe III"
                    Assert.Equal({"Selecione o Indice de Reutilização de Água!"}, Calculate(w))
                    w.indiceDeReutilizacaoComboBox.SelectedItem = "21 - 40%"
                    w.indiceDeAguaDeReusoComboBox.SelectedItem = "41 - 60%"

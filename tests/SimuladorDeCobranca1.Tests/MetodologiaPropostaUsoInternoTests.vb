@@ -107,7 +107,10 @@ Public Class MetodologiaPropostaUsoInternoTests
                    w.simRuralRadioButton.Checked = True
                    Calculate(w)
                    w.Close()
-                   w = Open("Mineração", "Especial", "100000", "50000", "10000", "10000")
+                   w = Open("Mineração", "Selecione", "100000", "50000", "10000", "10000")
+                   Assert.Empty(Calculate(w))
+                   Assert.Equal("R$ 0,00", w.resultadoDoValorCobradoTotalLabel.Text)
+                   w.classeDoCorpoHidricoComboBox.SelectedItem = "Especial"
                    Assert.False(w.gerarRelatorioButton.Visible)
                    Assert.Empty(Calculate(w))
                    Assert.Equal("20.000,00 | 40.000,00 | R$ 800,00 | R$ 800,00 | R$ 10,00 | R$ 1.610,00", Charges(w))

@@ -20,8 +20,10 @@ Public Class StartMenuTests
                            Return Forms._01_03_00_00_MetologiaDeOutrasBacias
                        End Function}
                        menu.Show()
+                       menu.DesktopLocation = New Drawing.Point(40, 30)
                        Dim window = press()
                        Assert.True(window.Visible)
+                       Assert.Equal(menu.DesktopLocation, window.DesktopLocation)
                        Assert.False(menu.Visible)
                        opened.Add(window)
                    Next

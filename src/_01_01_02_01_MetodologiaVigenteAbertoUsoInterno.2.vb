@@ -5,7 +5,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
     ''' Shows the main menu through its default form instance when this screen closes, so the user
     ''' is never left without an open window.
     ''' </summary>
-    Private Sub _01_02_01_NovaMetodologia_UsoInterno_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub _01_01_02_01_MetodologiaVigenteAbertoUsoInterno_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
 
         _01_00_00_00_MenuInicial.Show()
     End Sub

@@ -6,7 +6,7 @@ Public Class Produto04
 
     End Sub
 
-    Private Sub Produto01_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Produto04_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Relative path, resolved against the process's current working directory.
         produto04AxAcroPDF.LoadFile("RELATORIO-016-2016-RT04-REV00.pdf")
     End Sub

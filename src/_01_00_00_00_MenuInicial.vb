@@ -39,7 +39,7 @@ Public Class _01_00_00_00_MenuInicial
         Me.Hide()
     End Sub
 
-    Private Sub SairToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles arquivoSairToolStripMenuItem.Click
+    Private Sub arquivoSairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles arquivoSairToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -47,7 +47,7 @@ Public Class _01_00_00_00_MenuInicial
     ''' Windows opened from the menu bar appear alongside the menu, which stays visible. The Handles
     ''' clause, not the method name, ties each handler to its menu item.
     ''' </summary>
-    Private Sub UsoInternoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
+    Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoInternoToolStripMenuItem.Click
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_01_01_MetodologiaVigenteFechadoUsoInterno.Show()
@@ -58,13 +58,13 @@ Public Class _01_00_00_00_MenuInicial
     ''' The "Uso Externo" item under predefined parameters opens
     ''' _01_01_01_02_MetodologiaVigenteFechadoTransposicao.
     ''' </summary>
-    Private Sub UsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
+    Private Sub janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPredefinidosUsoExternoToolStripMenuItem.Click
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_01_02_MetodologiaVigenteFechadoTransposicao.Show()
     End Sub
 
-    Private Sub UsoInternoToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
+    Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoInternoToolStripMenuItem.Click
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.StartPosition = FormStartPosition.Manual
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_01_02_01_MetodologiaVigenteAbertoUsoInterno.Show()
@@ -74,19 +74,19 @@ Public Class _01_00_00_00_MenuInicial
     ''' The "Uso Externo" item under personalized parameters opens
     ''' _01_01_02_02_MetodologiaVigenteAbertoTransposicao.
     ''' </summary>
-    Private Sub UsoExternoToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
+    Private Sub janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasMetodologiaVigenteParametrosPersonalizadosUsoExternoToolStripMenuItem.Click
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.StartPosition = FormStartPosition.Manual
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.DesktopLocation = Me.DesktopLocation
         _01_01_02_02_MetodologiaVigenteAbertoTransposicao.Show()
     End Sub
 
-    Private Sub UsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
+    Private Sub janelasNovaMetodologiaUsoInternoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaUsoInternoToolStripMenuItem.Click
         _01_02_01_00_MetodologiaPropostaUsoInterno.StartPosition = FormStartPosition.Manual
         _01_02_01_00_MetodologiaPropostaUsoInterno.DesktopLocation = Me.DesktopLocation
         _01_02_01_00_MetodologiaPropostaUsoInterno.Show()
     End Sub
 
-    Private Sub PCHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
+    Private Sub janelasNovaMetodologiaPCHToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaPCHToolStripMenuItem.Click
         _01_02_02_00_MetodologiaPropostaPCH.StartPosition = FormStartPosition.Manual
         _01_02_02_00_MetodologiaPropostaPCH.DesktopLocation = Me.DesktopLocation
         _01_02_02_00_MetodologiaPropostaPCH.Show()
@@ -95,13 +95,13 @@ Public Class _01_00_00_00_MenuInicial
     ''' <summary>
     ''' The "Transposição" item opens _01_02_03_00_MetodologiaPropostaAlocacaoExterna.
     ''' </summary>
-    Private Sub TransposiçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
+    Private Sub janelasNovaMetodologiaTransposiçãoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasNovaMetodologiaTransposiçãoToolStripMenuItem.Click
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.StartPosition = FormStartPosition.Manual
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.DesktopLocation = Me.DesktopLocation
         _01_02_03_00_MetodologiaPropostaAlocacaoExterna.Show()
     End Sub
 
-    Private Sub BaciaDoParanaíbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
+    Private Sub janelasOutrasBaciasParanaíbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles janelasOutrasBaciasParanaíbaToolStripMenuItem.Click
         _01_03_01__00_BaciaDoParanaiba.StartPosition = FormStartPosition.Manual
         _01_03_01__00_BaciaDoParanaiba.DesktopLocation = Me.DesktopLocation
         _01_03_01__00_BaciaDoParanaiba.Show()

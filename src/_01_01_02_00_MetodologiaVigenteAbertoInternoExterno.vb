@@ -7,7 +7,7 @@ Public Class _01_01_02_00_MetodologiaVigenteAbertoInternoExterno
 
 
     ' INÍCIO >>> MENUS *************************************************************************************************************************************************************
-    Private Sub _01_02_00_NovaMetodologia_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub _01_01_02_00_MetodologiaVigenteAbertoInternoExterno_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
 
         ' Any way of closing this form, including the title-bar button, brings back the initial
         ' menu.

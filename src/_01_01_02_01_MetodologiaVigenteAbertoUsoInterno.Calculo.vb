@@ -313,9 +313,9 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 ValorCobradoDeLancamento = 0
                 lbl_ValorCobradoLancamento.Text = ValorCobradoDeLancamento.ToString("R$ #,##0.00")
 
-                ' With zero discharge there is no load to enter, so the DBO choices and both DBO
-                ' boxes are cleared, the discharge coefficient and the discharge price are
-                ' disabled, while t and the other two prices stay open.
+                ' With zero discharge there is no load to enter, so the DBO choices, both DBO
+                ' boxes and the discharge coefficient are cleared, the coefficient and the
+                ' discharge price are disabled, while t and the other two prices stay open.
                 rdbtt_CargaAnualDeDBO.Checked = False
                 rdbtt_ConcentracaoDeDBO.Checked = False
 
@@ -326,6 +326,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
                 txt_ConcentracaoDBO.Enabled = False
                 txt_CargaAnualDBO.Text = ""
                 txt_ConcentracaoDBO.Text = ""
+                txt_CoeficienteDeLancamento.Text = ""
                 txt_CoeficienteDeLancamento.Enabled = False
                 txt_CoeficienteMultiplicadorT.Enabled = True
 
@@ -350,13 +351,13 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
 
         ' This block and the next two cover the case without DBO input. They run only while
-        ' neither DBO field holds a number.
-        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And IsNumeric(txt_CoeficienteMultiplicadorT.Text)) Then
+        ' neither DBO field nor the discharge coefficient holds a number.
+        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text)) Then
             CoeficienteMultiplicadorT = txt_CoeficienteMultiplicadorT.Text
 
             txt_CoeficienteMultiplicadorT.Text = CoeficienteMultiplicadorT.ToString("#,##0.00#")
 
-        ElseIf txt_CoeficienteMultiplicadorT.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text = "0,00" And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And Not IsNumeric(txt_CoeficienteMultiplicadorT.Text) Then
+        ElseIf txt_CoeficienteMultiplicadorT.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text = "0,00" And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And Not IsNumeric(txt_CoeficienteMultiplicadorT.Text) Then
 
             gerarRelatorioButton.Enabled = False
             gerarRelatorioButton.Visible = False
@@ -378,7 +379,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
         End If
 
-        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text)) Then
+        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text)) Then
 
             PrecoPublicoUnitarioDeCaptacao = txt_PrecoPublicoUnitarioCaptacao.Text
             txt_PrecoPublicoUnitarioCaptacao.Text = PrecoPublicoUnitarioDeCaptacao.ToString("R$ #,##0.00")
@@ -387,7 +388,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
             ValorCobradoDeCaptacao = (VolumeAnualDeCaptacao * PrecoPublicoUnitarioDeCaptacao) * CoeficienteDeCaptacao
             lbl_ValorCobradoCaptacao.Text = ValorCobradoDeCaptacao.ToString("R$ #,##0.00")
 
-        ElseIf txt_PrecoPublicoUnitarioCaptacao.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And Not IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) Then
+        ElseIf txt_PrecoPublicoUnitarioCaptacao.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And Not IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) Then
 
             gerarRelatorioButton.Enabled = False
             gerarRelatorioButton.Visible = False
@@ -410,7 +411,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
         End If
 
 
-        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text)) Then
+        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text)) Then
 
             gerarRelatorioButton.Enabled = True
             gerarRelatorioButton.Visible = True
@@ -430,7 +431,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
             lbl_ValorCobradoTotal.Text = ValorCobradoTotal.ToString("R$ #,##0.00")
 
 
-        ElseIf txt_PrecoPublicoUnitarioCaptacao.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And Not IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text) Then
+        ElseIf txt_PrecoPublicoUnitarioCaptacao.Enabled And IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And Not IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text) Then
 
             gerarRelatorioButton.Enabled = False
             gerarRelatorioButton.Visible = False

@@ -351,7 +351,8 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
 
         ' This block and the next two cover the case without DBO input. They run only while
-        ' neither DBO field nor the discharge coefficient holds a number.
+        ' neither DBO field nor the discharge coefficient holds a number, and the two that charge
+        ' only at zero discharge.
         If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text)) Then
             CoeficienteMultiplicadorT = txt_CoeficienteMultiplicadorT.Text
 
@@ -379,7 +380,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
 
         End If
 
-        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text)) Then
+        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text = "0,00" And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text)) Then
 
             PrecoPublicoUnitarioDeCaptacao = txt_PrecoPublicoUnitarioCaptacao.Text
             txt_PrecoPublicoUnitarioCaptacao.Text = PrecoPublicoUnitarioDeCaptacao.ToString("R$ #,##0.00")
@@ -411,7 +412,7 @@ Partial Public Class _01_01_02_01_MetodologiaVigenteAbertoUsoInterno
         End If
 
 
-        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text)) Then
+        If (IsNumeric(txt_VolumeAnualCaptacao.Text) And txt_VolumeAnualCaptacao.Text <> "0,00" And IsNumeric(txt_VolumeAnualConsumo.Text) And IsNumeric(txt_VolumeAnualLancado.Text) And txt_VolumeAnualLancado.Text = "0,00" And Not IsNumeric(txt_CargaAnualDBO.Text) And Not IsNumeric(txt_ConcentracaoDBO.Text) And Not IsNumeric(txt_CoeficienteDeLancamento.Text) And IsNumeric(txt_CoeficienteMultiplicadorT.Text) And IsNumeric(txt_PrecoPublicoUnitarioCaptacao.Text) And IsNumeric(txt_PrecoPublicoUnitarioConsumo.Text)) Then
 
             gerarRelatorioButton.Enabled = True
             gerarRelatorioButton.Visible = True

@@ -84,11 +84,13 @@ Public Class MetodologiaVigenteAbertoUsoInternoTests
                    w.txt_VolumeAnualLancado.Text = "4000"
                    Assert.Equal({"Escolha uma opção de entrada: Carga Anual de DBO ou Concentração de DBO!"}, Calculate(w))
                    w.rdbtt_CargaAnualDeDBO.Checked = True
-                   Ui.Type(w.txt_CoeficienteDeLancamento, "1")
                    Ui.Type(w.txt_CoeficienteMultiplicadorT, "1")
                    Ui.Type(w.txt_PrecoPublicoUnitarioCaptacao, "0,01")
                    Ui.Type(w.txt_PrecoPublicoUnitarioConsumo, "0,02")
                    Ui.Type(w.txt_PrecoPublicoUnitarioLancamento, "0,07")
+                   Assert.Equal({"Insira a Carga Anual de DBO!"}, Calculate(w))
+                   Assert.Equal("R$ 0,00 | R$ 0,00 | R$ 0,00 | R$ 0,00", Charges(w))
+                   Ui.Type(w.txt_CoeficienteDeLancamento, "1")
                    Assert.Equal({"Insira a Carga Anual de DBO!"}, Calculate(w))
                    Assert.Equal("R$ 0,00 | R$ 0,00 | R$ 0,00 | R$ 0,00", Charges(w))
                    w.Close()
